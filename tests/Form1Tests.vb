@@ -32,21 +32,19 @@ Public Class Form1Tests
     End Function
 
     ' The left edge and bottom line of the grid that starts 20 below the label's corner.
-    Private Shared Function GridAt(page As PreviewPageInfo, x As Integer, y As Integer) As Boolean
-        Return Inked(page, x - 1, y + 80, 2, 20) AndAlso Inked(page, x + 100, y + 159, 20, 2)
+    Private Shared Function GridAt(info As PreviewPageInfo, x As Integer, y As Integer) As Boolean
+        Return Inked(info, x - 1, y + 80, 2, 20) AndAlso Inked(info, x + 100, y + 159, 20, 2)
     End Function
 
+    ' One case a label button, pre1 to pre10, with its corner from Slots.
+    Public Shared ReadOnly Property LabelButtons As IEnumerable(Of Object())
+        Get
+            Return Enumerable.Range(0, 10).Select(Function(i) New Object() {"pre" & (i + 1), Slots(i, 0), Slots(i, 1)})
+        End Get
+    End Property
+
     <Theory>
-    <InlineData("pre1", 88, 58)>
-    <InlineData("pre2", 428, 58)>
-    <InlineData("pre3", 88, 276)>
-    <InlineData("pre4", 428, 276)>
-    <InlineData("pre5", 88, 493)>
-    <InlineData("pre6", 428, 493)>
-    <InlineData("pre7", 88, 710)>
-    <InlineData("pre8", 428, 710)>
-    <InlineData("pre9", 88, 925)>
-    <InlineData("pre10", 428, 925)>
+    <MemberData(NameOf(LabelButtons))>
     Public Sub NamedLabelPrintsOnePageAtItsSlot(buttonName As String, x As Integer, y As Integer)
         Dim pages = PrintedPages(buttonName, "12345", "山田太郎")
         Assert.Single(pages)
