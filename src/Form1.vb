@@ -71,6 +71,7 @@ Public Class Form1
             Y = Y + 20
             .DrawLine(Pens.Black, X + 260, Y, X, Y)
         End With
+        font.Dispose()
         ' Each job is exactly one page.
         e.HasMorePages = False
     End Sub
@@ -249,6 +250,7 @@ Public Class Form1
                 .DrawLine(Pens.Black, X + 260, Y, X, Y)
             End With
         Next
+        font.Dispose()
         e.HasMorePages = False
     End Sub
 
