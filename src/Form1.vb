@@ -107,7 +107,7 @@ Public Class Form1
         Y = 276
         PrintDocument1.Print()
     End Sub
-    Private Sub pre5_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pre5.Click
+    Private Sub pre5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pre5.Click
         X = 88
         Y = 493
         PrintDocument1.Print()
